@@ -1,0 +1,43 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+' Both tests touch Windows Forms, so they share one class and run one after the other.
+Public Class FormTests
+
+    Private Class Startup
+        Inherits Global.crc16.My.MyApplication
+
+        Public Function CreateMainForm() As Form
+            OnCreateMainForm()
+            Return MainForm
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub StartOpensCrcWindow()
+        Dim form = New Startup().CreateMainForm()
+        Assert.IsType(Of Global.crc16.frm_crc16)(form)
+        Assert.Equal("crc16 example", form.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FindCrcShowsAllResults()
+        Using form As New Global.crc16.frm_crc16()
+            form.Show()
+            form.txt_message.Text = "FF"
+            form.btn_crc.PerformClick()
+            form.txt_message.Text = "1103006B0003"
+            form.btn_crc.PerformClick()
+
+            Assert.Equal("6", form.lbl_msg_lenght.Text)
+            Assert.Equal("7687", form.lbl_crc.Text)
+            Assert.Equal("7687", form.lbl_func.Text)
+            ' Ten lines a byte, and only this click's.
+            Dim log = form.crc_process.Lines.Where(Function(line) line <> "").ToArray()
+            Assert.Equal(60, log.Length)
+            Assert.Equal("msg byte  11", log(0))
+            Assert.StartsWith("rotate 8   8776 ", log(59))
+        End Using
+    End Sub
+
+End Class
