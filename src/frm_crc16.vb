@@ -59,7 +59,7 @@ Public Class frm_crc16
         crc16_high = Int((crc16_x1 And 65280) / 256)
         crc16_low = crc16_x1 And 255
         ' Low byte first, matching the swapped value returned by Module1.crc16.
-        crc16 = Hex(crc16_low) + Hex(crc16_high)
+        crc16 = Hex(crc16_low) + crc16_high.ToString("X2")
         lbl_crc.Text = crc16
         lbl_func.Text = Hex(Module1.crc16(txt_message.Text))
     End Sub

@@ -26,17 +26,18 @@ Public Class FormTests
             form.Show()
             form.txt_message.Text = "FF"
             form.btn_crc.PerformClick()
-            form.txt_message.Text = "1103006B0003"
+            ' The high byte 0A keeps its leading zero.
+            form.txt_message.Text = "010300000001"
             form.btn_crc.PerformClick()
 
             Assert.Equal("6", form.lbl_msg_lenght.Text)
-            Assert.Equal("7687", form.lbl_crc.Text)
-            Assert.Equal("7687", form.lbl_func.Text)
+            Assert.Equal("840A", form.lbl_crc.Text)
+            Assert.Equal("840A", form.lbl_func.Text)
             ' Ten lines a byte, and only this click's.
             Dim log = form.crc_process.Lines.Where(Function(line) line <> "").ToArray()
             Assert.Equal(60, log.Length)
-            Assert.Equal("msg byte  11", log(0))
-            Assert.StartsWith("rotate 8   8776 ", log(59))
+            Assert.Equal("msg byte  01", log(0))
+            Assert.StartsWith("rotate 8   A84 ", log(59))
         End Using
     End Sub
 
