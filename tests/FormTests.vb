@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Imports Xunit
 
 ' Both tests touch Windows Forms, so they share one class and run one after the other.
