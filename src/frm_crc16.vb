@@ -33,7 +33,15 @@ Public Class frm_crc16
         For byte_index = 1 To message_size * 2 Step +2
 
             char2byte = Mid(message, byte_index, 2)
-            byte_data = Convert.ToInt32(char2byte, 16) '0x00EF to Int
+            Try
+                byte_data = Convert.ToInt32(char2byte, 16) '0x00EF to Int
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+                ' Not a hex pair: log it and show no CRC rather than the last one.
+                crc_process.Text = crc_process.Text + "not hex   " + char2byte + vbNewLine
+                lbl_crc.Text = ""
+                lbl_func.Text = ""
+                Exit Sub
+            End Try
             crc_process.Text = crc_process.Text + "msg byte  " + char2byte + vbNewLine
             crc16_x1 = crc16_x1 Xor byte_data
             crc_process.Text = crc_process.Text + "xor           " + Hex(crc16_x1) + vbNewLine

@@ -25,6 +25,11 @@ Public Class FormTests
             form.Show()
             form.txt_message.Text = "FF"
             form.btn_crc.PerformClick()
+            ' Text that is not hex is logged and shows no CRC, not FF00 from the last click.
+            form.txt_message.Text = "11G3"
+            form.btn_crc.PerformClick()
+            Assert.Equal("", form.lbl_crc.Text & form.lbl_func.Text)
+            Assert.EndsWith("not hex   G3", form.crc_process.Text.TrimEnd())
             ' The high byte 0A keeps its leading zero.
             form.txt_message.Text = "010300000001"
             form.btn_crc.PerformClick()
