@@ -14,11 +14,9 @@ Module Module1
         Dim byte_index As Integer
         Dim char2byte As String
         Dim byte_data As UInt16
-        Dim crc16_result As UInt16
         Dim crc16_high As UInt16
         Dim crc16_low As UInt16
         Dim carry As Boolean
-        Dim crco(1) As Byte
         Dim rotate_index As Byte
         '---------set up crc -------------
         Dim crc16_x1 As UInt16 = 65535 '0xFFFF unit 16

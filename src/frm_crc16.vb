@@ -10,11 +10,9 @@ Public Class frm_crc16
         Dim byte_index As Integer
         Dim char2byte As String
         Dim byte_data As UInt16
-        Dim crc16_result As UInt16
         Dim crc16_high As UInt16
         Dim crc16_low As UInt16
         Dim carry As Boolean
-        Dim crco(1) As Byte
         Dim crc16 As String
 
         Dim rotate_index As Byte
